@@ -23,12 +23,14 @@ Public Class Form1
     Public whoLost As String
     Public startLcp1 As Point, startLcp2 As Point
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The players' places in the designer are where every game and every life starts.
+        startLcp1 = Player1.Location
+        startLcp2 = Player2.Location
+        RestartGame()
+    End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' The labels are refreshed at the start of a tick. After a hit stops Timer1 they keep
-        ' showing the count from before the hit until the timer runs again.
-        Label1.Text = "Lives: " & p1Lives
-        Label2.Text = "Lives: " & p2Lives
         'Collission detection between walls
         CheckCollision(PictureBox2)
         CheckCollision(PictureBox4)
@@ -229,6 +231,8 @@ Public Class Form1
             End If
         Next
         'End of moving all lasers
+        Label1.Text = "Lives: " & p1Lives
+        Label2.Text = "Lives: " & p2Lives
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -814,6 +818,7 @@ Public Class Form1
         APressed = False
         DPressed = False
         WPressed = False
+        SPressed = False
         KPressed = False
         GPressed = False
         rotatedImage1 = New Bitmap(My.Resources.p1___blue)
