@@ -77,7 +77,7 @@ Public Class Form1
         'End of Collission detection between walls
 
         'Detection of when lasers hit the wall
-        For Each thing In Controls
+        For Each thing In New ArrayList(Controls)
             If TypeOf thing Is PictureBox Then 'check the type of the object thing
                 ' Any PictureBox with "Laser" at characters 2 to 6 of its name is treated as a
                 ' laser, which matches the names built in Createp1Laser and Createp2Laser. Every
@@ -92,10 +92,12 @@ Public Class Form1
                         thing.Tag = "" 'reset "Tag"
                         thing.Visible = False 'make invisible
                         Me.Controls.Remove(thing) 'remove thing
+                        thing.Dispose()
                     ElseIf thing.Location.Y > Me.Height Or thing.Location.Y < 0 Or thing.Location.X > Me.Width Or thing.Location.X < 0 Then 'if the laser gets to the outside of the Form
                         thing.Tag = "" 'reset "Tag"
                         thing.Visible = False 'make invisible
                         Me.Controls.Remove(thing) 'remove thing
+                        thing.Dispose()
                     ElseIf thing.Bounds.IntersectsWith(Player1.Bounds) Then 'if laser hits p1
                         ' Stopping both timers freezes movement and firing until ResumeGame or
                         ' RestartGame turns them back on. The laser that hit stays on the form,
@@ -104,7 +106,7 @@ Public Class Form1
                         Timer1.Enabled = False
                         Timer2.Enabled = False
                         p1Lives = p1Lives - 1
-                        If p1Lives = 0 Then
+                        If p1Lives <= 0 Then
                             whoLost = "player 1!"
                             FinishedGameForm.Show()
                         Else
@@ -115,7 +117,7 @@ Public Class Form1
                         Timer1.Enabled = False
                         Timer2.Enabled = False
                         p2Lives = p2Lives - 1
-                        If p2Lives = 0 Then
+                        If p2Lives <= 0 Then
                             whoLost = "player 2!"
                             FinishedGameForm.Show()
                         Else
@@ -651,8 +653,8 @@ Public Class Form1
             End If
             .BorderStyle = BorderStyle.FixedSingle
             .Visible = True
-            .BringToFront()
             Controls.Add(myLaser)
+            .BringToFront()
             i = i + 1
         End With
 
@@ -687,8 +689,8 @@ Public Class Form1
             End If
             .BorderStyle = BorderStyle.FixedSingle
             .Visible = True
-            .BringToFront()
             Controls.Add(myLaser)
+            .BringToFront()
             i = i + 1
         End With
 
@@ -701,10 +703,11 @@ Public Class Form1
     Public Sub ResumeGame()
         Player1.Location = New Point(startLcp1)
         Player2.Location = New Point(startLcp2)
-        For Each thing In Controls
+        For Each thing In New ArrayList(Controls)
             If TypeOf thing Is PictureBox Then 'check the type of the object thing 
                 If thing.Name.SubString(2, 5) = "Laser" Then 'check if thing is "Laser" 
                     Me.Controls.Remove(thing)
+                    thing.Dispose()
                 End If
             End If
         Next
@@ -759,10 +762,11 @@ Public Class Form1
         GPressed = False
         Timer1.Enabled = True
         Timer2.Enabled = True
-        For Each thing In Controls
+        For Each thing In New ArrayList(Controls)
             If TypeOf thing Is PictureBox Then
                 If thing.Name.SubString(2, 5) = "Laser" Then
                     Me.Controls.Remove(thing)
+                    thing.Dispose()
                 End If
             End If
         Next
@@ -827,10 +831,11 @@ Public Class Form1
         p2Lives = 5
         Timer1.Enabled = True
         Timer2.Enabled = True
-        For Each thing In Controls
+        For Each thing In New ArrayList(Controls)
             If TypeOf thing Is PictureBox Then
                 If thing.Name.SubString(2, 5) = "Laser" Then
                     Me.Controls.Remove(thing)
+                    thing.Dispose()
                 End If
             End If
         Next

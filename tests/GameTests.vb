@@ -57,6 +57,16 @@ Public Class GameTests
         Next
     End Sub
 
+    ' Fires three lasers for each player while the timers are stopped, so they all stay on the form.
+    Private Sub FireVolley()
+        For n = 1 To 3
+            Raise(Game.Timer2, "OnTick", EventArgs.Empty)
+            Press(Keys.L)
+            Press(Keys.F)
+        Next
+        Assert.Equal(7, Lasers().Count)
+    End Sub
+
     <Fact>
     Public Sub StartOpensForm1AsTheMainForm()
         MyProject.Forms.Form1 = Nothing
@@ -163,6 +173,7 @@ Public Class GameTests
         Assert.True(MyProject.Forms.LostLifeForm.Visible)
         Assert.Equal("You lost a life, player 1!", MyProject.Forms.LostLifeForm.Label1.Text)
 
+        FireVolley()
         MyProject.Forms.LostLifeForm.Button1.PerformClick()
         Assert.Equal(start1, Game.Player1.Location)
         Assert.Equal(start2, Game.Player2.Location)
@@ -187,6 +198,7 @@ Public Class GameTests
         Assert.True(MyProject.Forms.FinishedGameForm.Visible)
         Assert.Equal("You lost the game, player 1!", MyProject.Forms.FinishedGameForm.Label1.Text)
 
+        FireVolley()
         MyProject.Forms.FinishedGameForm.Button1.PerformClick()
         Assert.Equal(5, Game.p1Lives)
         Assert.Equal(5, Game.p2Lives)
