@@ -32,48 +32,48 @@ Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         'Collission detection between walls
-        CheckCollision(PictureBox2)
-        CheckCollision(PictureBox4)
-        CheckCollision(PictureBox7)
-        CheckCollision(PictureBox8)
-        CheckCollision(PictureBox11)
-        CheckCollision(PictureBox12)
-        CheckCollision(PictureBox13)
-        CheckCollision(PictureBox14)
-        CheckCollision(PictureBox15)
-        CheckCollision(PictureBox16)
-        CheckCollision(PictureBox17)
-        CheckCollision(PictureBox18)
-        CheckCollision(PictureBox19)
-        CheckCollision(PictureBox20)
-        CheckCollision(PictureBox21)
-        CheckCollision(PictureBox22)
-        CheckCollision(PictureBox23)
-        CheckCollision(PictureBox24)
-        CheckCollision(PictureBox25)
-        CheckCollision(PictureBox26)
-        CheckCollision(Player2)
-        CheckCollisionn(PictureBox2)
-        CheckCollisionn(PictureBox4)
-        CheckCollisionn(PictureBox7)
-        CheckCollisionn(PictureBox8)
-        CheckCollisionn(PictureBox11)
-        CheckCollisionn(PictureBox12)
-        CheckCollisionn(PictureBox13)
-        CheckCollisionn(PictureBox14)
-        CheckCollisionn(PictureBox15)
-        CheckCollisionn(PictureBox16)
-        CheckCollisionn(PictureBox17)
-        CheckCollisionn(PictureBox18)
-        CheckCollisionn(PictureBox19)
-        CheckCollisionn(PictureBox20)
-        CheckCollisionn(PictureBox21)
-        CheckCollisionn(PictureBox22)
-        CheckCollisionn(PictureBox23)
-        CheckCollisionn(PictureBox24)
-        CheckCollisionn(PictureBox25)
-        CheckCollisionn(PictureBox26)
-        CheckCollisionn(Player1)
+        Checkp1Collision(PictureBox2)
+        Checkp1Collision(PictureBox4)
+        Checkp1Collision(PictureBox7)
+        Checkp1Collision(PictureBox8)
+        Checkp1Collision(PictureBox11)
+        Checkp1Collision(PictureBox12)
+        Checkp1Collision(PictureBox13)
+        Checkp1Collision(PictureBox14)
+        Checkp1Collision(PictureBox15)
+        Checkp1Collision(PictureBox16)
+        Checkp1Collision(PictureBox17)
+        Checkp1Collision(PictureBox18)
+        Checkp1Collision(PictureBox19)
+        Checkp1Collision(PictureBox20)
+        Checkp1Collision(PictureBox21)
+        Checkp1Collision(PictureBox22)
+        Checkp1Collision(PictureBox23)
+        Checkp1Collision(PictureBox24)
+        Checkp1Collision(PictureBox25)
+        Checkp1Collision(PictureBox26)
+        Checkp1Collision(Player2)
+        Checkp2Collision(PictureBox2)
+        Checkp2Collision(PictureBox4)
+        Checkp2Collision(PictureBox7)
+        Checkp2Collision(PictureBox8)
+        Checkp2Collision(PictureBox11)
+        Checkp2Collision(PictureBox12)
+        Checkp2Collision(PictureBox13)
+        Checkp2Collision(PictureBox14)
+        Checkp2Collision(PictureBox15)
+        Checkp2Collision(PictureBox16)
+        Checkp2Collision(PictureBox17)
+        Checkp2Collision(PictureBox18)
+        Checkp2Collision(PictureBox19)
+        Checkp2Collision(PictureBox20)
+        Checkp2Collision(PictureBox21)
+        Checkp2Collision(PictureBox22)
+        Checkp2Collision(PictureBox23)
+        Checkp2Collision(PictureBox24)
+        Checkp2Collision(PictureBox25)
+        Checkp2Collision(PictureBox26)
+        Checkp2Collision(Player1)
         'End of Collission detection between walls
 
         'Detection of when lasers hit the wall
@@ -84,7 +84,7 @@ Public Class Form1
                 ' PictureBox on the form needs a name of at least 7 characters, or SubString
                 ' throws here and in ResumeGame and RestartGame.
                 If thing.Name.SubString(2, 5) = "Laser" Then 'check if thing is "Laser"
-                    ' This wall list must match the CheckCollision and CheckCollisionn calls
+                    ' This wall list must match the Checkp1Collision and Checkp2Collision calls
                     ' above. A wall in only one list stops players but not lasers, or the reverse.
                     ' Walls are tested before players, so a laser touching both a wall and a
                     ' player is removed without costing a life.
@@ -539,7 +539,7 @@ Public Class Form1
     ''' For a 21 x 77 wall at (216, 181) and the 21 x 22 player, the first test matches X from 197
     ''' to 236 and Y from 161 to 257.
     ''' </summary>
-    Public Sub CheckCollision(ByRef src As System.Windows.Forms.PictureBox)
+    Public Sub Checkp1Collision(ByRef src As System.Windows.Forms.PictureBox)
         If Player1.Location.X > (src.Location.X - Player1.Width + 1) And Player1.Location.X < (src.Location.X + src.Size.Width) And Player1.Location.Y > (src.Location.Y - Player1.Height + 1) And Player1.Location.Y < (src.Location.Y + src.Size.Height) Then
             Player1.Top = Player1.Top
             Player1.Left = Player1.Left + 1
@@ -567,9 +567,9 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' These are the same tests as CheckCollision, for Player2 and p2Intersect.
+    ''' These are the same tests as Checkp1Collision, for Player2 and p2Intersect.
     ''' </summary>
-    Public Sub CheckCollisionn(ByRef src As System.Windows.Forms.PictureBox)
+    Public Sub Checkp2Collision(ByRef src As System.Windows.Forms.PictureBox)
         If Player2.Location.X > (src.Location.X - Player2.Width + 1) And Player2.Location.X < (src.Location.X + src.Size.Width) And Player2.Location.Y > (src.Location.Y - Player2.Height + 1) And Player2.Location.Y < (src.Location.Y + src.Size.Height) Then
             Player2.Top = Player2.Top
             Player2.Left = Player2.Left + 1
