@@ -8,7 +8,7 @@ Public Class Form1
     ''' </summary>
     Public myDirection1 As Integer, myDirection2 As Integer
     Public p1Intersect As Boolean, p2Intersect As Boolean
-    Public LeftPressed As Boolean, RightPressed As Boolean, UpPressed As Boolean, DownPressed As Boolean, APressed As Boolean, DPressed As Boolean, WPressed As Boolean, SPressed As Boolean, KPressed As Boolean, GPressed As Boolean
+    Public LeftPressed As Boolean, RightPressed As Boolean, UpPressed As Boolean, DownPressed As Boolean, APressed As Boolean, DPressed As Boolean, WPressed As Boolean, SPressed As Boolean, LPressed As Boolean, FPressed As Boolean
     ''' <summary>
     ''' p1Angle and p2Angle hold the way each figure faces, using the same codes 1 to 4 as the
     ''' directions. A new laser flies that way.
@@ -239,11 +239,11 @@ Public Class Form1
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         'Timer is for the shooting of the laser
-        If KPressed = True Then
-            KPressed = False
+        If LPressed = True Then
+            LPressed = False
         End If
-        If GPressed = True Then
-            GPressed = False
+        If FPressed = True Then
+            FPressed = False
         End If
         'End of Timer for the shooting of the Laser
     End Sub
@@ -597,20 +597,20 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' KPressed limits Player1 to one laser until the next Timer2 tick clears it. Key repeats in
+    ''' LPressed limits Player1 to one laser until the next Timer2 tick clears it. Key repeats in
     ''' between fire nothing. Timer2 keeps the WinForms default interval of 100 ms.
     ''' </summary>
     Public Sub Shootp1Laser()
-        If KPressed = False Then
+        If LPressed = False Then
             Createp1Laser()
-            KPressed = True
+            LPressed = True
         End If
     End Sub
 
     Public Sub Shootp2Laser()
-        If GPressed = False Then
+        If FPressed = False Then
             Createp2Laser()
-            GPressed = True
+            FPressed = True
         End If
     End Sub
 
@@ -758,8 +758,8 @@ Public Class Form1
         DPressed = False
         WPressed = False
         SPressed = False
-        KPressed = False
-        GPressed = False
+        LPressed = False
+        FPressed = False
         Timer1.Enabled = True
         Timer2.Enabled = True
         For Each thing In New ArrayList(Controls)
@@ -823,8 +823,8 @@ Public Class Form1
         DPressed = False
         WPressed = False
         SPressed = False
-        KPressed = False
-        GPressed = False
+        LPressed = False
+        FPressed = False
         rotatedImage1 = New Bitmap(My.Resources.p1___blue)
         rotatedImage2 = New Bitmap(My.Resources.p2___red)
         p1Lives = 5
@@ -842,11 +842,11 @@ Public Class Form1
     End Sub
 
     Private Sub Timer2_Tick1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        If KPressed = True Then
-            KPressed = False
+        If LPressed = True Then
+            LPressed = False
         End If
-        If GPressed = True Then
-            GPressed = False
+        If FPressed = True Then
+            FPressed = False
         End If
     End Sub
 End Class
