@@ -21,12 +21,12 @@ Public Class Form1
     ''' lost-life or end form is shown.
     ''' </summary>
     Public whoLost As String
-    Public startLcp1 As Point, startLcp2 As Point
+    Public startLocation1 As Point, startLocation2 As Point
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The players' places in the designer are where every game and every life starts.
-        startLcp1 = Player1.Location
-        startLcp2 = Player2.Location
+        startLocation1 = Player1.Location
+        startLocation2 = Player2.Location
         RestartGame()
     End Sub
 
@@ -697,12 +697,13 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This puts the players back at startLcp1 and startLcp2, removes all lasers, turns the figures
-    ''' back to angles 1 and 2, clears every key flag and restarts both timers. Lives are kept.
+    ''' This puts the players back at startLocation1 and startLocation2, removes all lasers, turns
+    ''' the figures back to angles 1 and 2, clears every key flag and restarts both timers. Lives
+    ''' are kept.
     ''' </summary>
     Public Sub ResumeGame()
-        Player1.Location = New Point(startLcp1)
-        Player2.Location = New Point(startLcp2)
+        Player1.Location = startLocation1
+        Player2.Location = startLocation2
         For Each thing In New ArrayList(Controls)
             If TypeOf thing Is PictureBox Then 'check the type of the object thing 
                 If thing.Name.SubString(2, 5) = "Laser" Then 'check if thing is "Laser" 
@@ -776,8 +777,8 @@ Public Class Form1
     ''' This does the same as ResumeGame and also sets both players back to 5 lives.
     ''' </summary>
     Public Sub RestartGame()
-        Player1.Location = New Point(startLcp1)
-        Player2.Location = New Point(startLcp2)
+        Player1.Location = startLocation1
+        Player2.Location = startLocation2
         i = 1
         If p1Angle = 1 Then
 
